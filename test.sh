@@ -8,7 +8,7 @@ runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.conso
 export MONO_IOMAP=all
 passed=0; failed=0
 for dll in */tests/bin/Debug/*.Tests.dll; do
-  out=$(mono "$runner" "$dll" -noshadow 2>&1); echo "$out"
+  out=$(mono "$runner" "$dll" -noshadow -noappdomain 2>&1); echo "$out"
   line=$(echo "$out" | grep -E 'Total: [0-9]+' | tail -1)
   [ -n "$line" ] || { failed=$((failed + 1)); continue; }
   total=$(echo "$line" | sed -E 's/.*Total: ([0-9]+).*/\1/')

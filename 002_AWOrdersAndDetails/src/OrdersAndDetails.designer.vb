@@ -394,7 +394,7 @@ Partial Class OrdersAndDetails
         Me.SalesOrderHeaderBindingNavigator.BindingSource = Me.SalesOrderHeaderBindingSource
         Me.SalesOrderHeaderBindingNavigator.CountItem = Me.bindingNavigatorCountItem
         Me.SalesOrderHeaderBindingNavigator.CountItemFormat = "of {0}"
-        Me.SalesOrderHeaderBindingNavigator.DeleteItem = Me.bindingNavigatorDeleteItem
+        Me.SalesOrderHeaderBindingNavigator.DeleteItem = Nothing
         Me.SalesOrderHeaderBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.bindingNavigatorMoveFirstItem, Me.bindingNavigatorMovePreviousItem, Me.bindingNavigatorSeparator, Me.bindingNavigatorPositionItem, Me.bindingNavigatorCountItem, Me.bindingNavigatorSeparator1, Me.bindingNavigatorMoveNextItem, Me.bindingNavigatorMoveLastItem, Me.bindingNavigatorSeparator2, Me.bindingNavigatorAddNewItem, Me.bindingNavigatorDeleteItem, Me.bindingNavigatorSaveItem})
         Me.SalesOrderHeaderBindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.SalesOrderHeaderBindingNavigator.MoveFirstItem = Me.bindingNavigatorMoveFirstItem
@@ -521,7 +521,7 @@ Partial Class OrdersAndDetails
         '
         'OnlineOrderFlagCheckBox
         '
-        Me.OnlineOrderFlagCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalesOrderHeaderBindingSource, "OnlineOrderFlag", True))
+        Me.OnlineOrderFlagCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.SalesOrderHeaderBindingSource, "OnlineOrderFlag", True))
         Me.OnlineOrderFlagCheckBox.Location = New System.Drawing.Point(312, 66)
         Me.OnlineOrderFlagCheckBox.Name = "OnlineOrderFlagCheckBox"
         Me.OnlineOrderFlagCheckBox.Size = New System.Drawing.Size(15, 20)

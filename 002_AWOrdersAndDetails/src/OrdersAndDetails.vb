@@ -5,10 +5,12 @@ Public Class OrdersAndDetails
             Me.Cursor = Cursors.WaitCursor
             Application.DoEvents()
             ' Commit pending edits in the bound fields and the grid so that Update sees the value
-            ' still being typed.
+            ' still being typed (ValidateChildren hands it to its binding: Mono's EndEdit does not); the grid
+            ' first, so that the cell being typed is in its row before the row is ended.
+            Me.ValidateChildren()
+            Me.SalesOrderDetailDataGridView.EndEdit()
             Me.SalesOrderDetailBindingSource.EndEdit()
             Me.SalesOrderHeaderBindingSource.EndEdit()
-            Me.SalesOrderDetailDataGridView.EndEdit()
             ' Line items are written before their headers.
             Me.SalesOrderDetailTableAdapter.Update(Me.AdventureWorksDataSet.SalesOrderDetail)
             Me.SalesOrderHeaderTableAdapter.Update(Me.AdventureWorksDataSet.SalesOrderHeader)
@@ -26,6 +28,11 @@ Public Class OrdersAndDetails
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.SalesOrderHeaderTableAdapter.FillTop1000Headers(Me.AdventureWorksDataSet.SalesOrderHeader)
         Me.SalesOrderDetailTableAdapter.FillTop1000Details(Me.AdventureWorksDataSet.SalesOrderDetail)
+        ' Under Mono the lines' relation member, set in InitializeComponent while the header
+        ' BindingSource is still initializing, is dropped: set it again and rebind the grid to it.
+        Me.SalesOrderDetailBindingSource.DataMember = "FK_SalesOrderDetail_SalesOrderHeader_SalesOrderID"
+        Me.SalesOrderDetailDataGridView.DataSource = Nothing
+        Me.SalesOrderDetailDataGridView.DataSource = Me.SalesOrderDetailBindingSource
         FormatCurrency()
     End Sub
 
@@ -45,12 +52,10 @@ Public Class OrdersAndDetails
     End Sub
 
     Private Sub SalesOrderDetailDataGridView_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles SalesOrderDetailDataGridView.UserAddedRow
-        With Me.SalesOrderDetailDataGridView
-            ' After UserAddedRow the grid appends a fresh new-row placeholder as the last row, so
-            ' the row the user just started is second from the end.
-            .Rows(.RowCount - 2).Cells("rowguid").Value = System.Guid.NewGuid()
-            .Rows(.RowCount - 2).Cells("ModifiedDate").Value = Now()
-        End With
+        ' e.Row is the row the user just started (Mono raises the event before it appends the
+        ' next new-row placeholder, so the row second from the end is the line above it).
+        e.Row.Cells("rowguid").Value = System.Guid.NewGuid()
+        e.Row.Cells("ModifiedDate").Value = Now()
     End Sub
 
     Private Sub bindingNavigatorDeleteItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bindingNavigatorDeleteItem.Click
@@ -58,6 +63,13 @@ Public Class OrdersAndDetails
         intResult = MsgBox("Are you sure you want to delete this order?", _
                         MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Delete OrderHeader and Details")
         If intResult = MsgBoxResult.Yes Then
+            ' The data set's relation does not cascade: the order's line items go with it here.
+            Dim header As AdventureWorksDataSet.SalesOrderHeaderRow = _
+                CType(CType(Me.SalesOrderHeaderBindingSource.Current, DataRowView).Row, AdventureWorksDataSet.SalesOrderHeaderRow)
+            For Each line As AdventureWorksDataSet.SalesOrderDetailRow In header.GetSalesOrderDetailRows()
+                line.Delete()
+            Next
+            Me.SalesOrderHeaderBindingSource.RemoveCurrent()
         End If
     End Sub
 

@@ -1,0 +1,132 @@
+Imports AWOrdersAndDetails.AdventureWorksDataSetTableAdapters
+
+''' <summary>Jobs B1 to B5 through the OrdersAndDetails form, against the SQL Server stand-in.</summary>
+<Collection("Forms")> _
+Public Class FormTests
+    Implements IDisposable
+
+    Private m_form As OrdersAndDetails
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If m_form IsNot Nothing Then m_form.Close()
+    End Sub
+
+    ' A new order with two lines, which is the newest and so the one the form shows first.
+    Private Shared Function InsertOrder() As Integer
+        Dim headers As New SalesOrderHeaderTableAdapter()
+        Dim comment As String = "form " & Guid.NewGuid().ToString()
+        headers.Insert(1, #7/3/2001#, #7/15/2001#, #7/10/2001#, 1, True, "SO-F", Nothing, "10-4030-000002", 2, 2, _
+            Nothing, 1, 920, 920, 1, Nothing, Nothing, Nothing, 100D, 8D, 2.5D, 110.5D, comment, Guid.NewGuid(), #7/3/2001#)
+        Dim id As Integer = (From h As AdventureWorksDataSet.SalesOrderHeaderRow In headers.GetData() _
+                             Where Not h.IsCommentNull() AndAlso h.Comment = comment Select h.SalesOrderID).Single()
+        Dim details As New SalesOrderDetailTableAdapter()
+        details.Insert(id, 1, "L1", 1, 707, 1, 20D, 0D, 20D, Guid.NewGuid(), #7/3/2001#)
+        details.Insert(id, 2, "L2", 4, 708, 1, 20D, 0D, 80D, Guid.NewGuid(), #7/3/2001#)
+        Return id
+    End Function
+
+    Private Function Text(ByVal name As String) As String
+        Return FormDriver.Find(Of Control)(m_form, name).Text
+    End Function
+
+    ' Types into a field as a user does: the field has the focus while its text changes.
+    Private Sub Type(ByVal name As String, ByVal value As String)
+        Dim box As TextBox = FormDriver.Find(Of TextBox)(m_form, name)
+        box.Focus()
+        box.Text = value
+    End Sub
+
+    Private ReadOnly Property Grid() As DataGridView
+        Get
+            Return FormDriver.Find(Of DataGridView)(m_form, "SalesOrderDetailDataGridView")
+        End Get
+    End Property
+
+    Private Function GridColumn(ByVal column As String) As String()
+        Return (From r As DataGridViewRow In Grid.Rows Where Not r.IsNewRow Select Convert.ToString(r.Cells(column).Value)).ToArray()
+    End Function
+
+    Private Sub Navigate(ByVal item As String)
+        FormDriver.Click(m_form, "SalesOrderHeaderBindingNavigator", item)
+    End Sub
+
+    Private Function Save() As List(Of String)
+        Return FormDriver.Answering(DialogResult.OK, Sub() Navigate("bindingNavigatorSaveItem"))
+    End Function
+
+    <Fact()> _
+    Public Sub LoadShowsTheNewestOrderWithItsLinesAndMoneyAsCurrency()
+        Dim id As Integer = InsertOrder()
+        m_form = FormDriver.Open(Of OrdersAndDetails)()
+        Assert.Equal(id.ToString(), Text("SalesOrderIDTextBox"))
+        Assert.Equal("$100.00", Text("SubTotalTextBox"))
+        Assert.Equal("$110.50", Text("TotalDueTextBox"))
+        Assert.Equal(New String() {"707", "708"}, GridColumn("ProductID"))
+    End Sub
+
+    <Fact()> _
+    Public Sub TheNavigatorMovesBetweenOrdersAndTheLinesFollow()
+        m_form = FormDriver.Open(Of OrdersAndDetails)()
+        Navigate("bindingNavigatorMoveLastItem")
+        Assert.Equal("43659", Text("SalesOrderIDTextBox"))
+        Assert.Equal("$24,643.94", Text("SubTotalTextBox"))
+        Assert.Equal(New String() {"776", "777", "778"}, GridColumn("ProductID"))
+        Navigate("bindingNavigatorMovePreviousItem")
+        Assert.Equal("43660", Text("SalesOrderIDTextBox"))
+        Assert.Equal(New String() {"762", "758"}, GridColumn("ProductID"))
+    End Sub
+
+    <Fact()> _
+    Public Sub AnEditedFieldAndAnEditedLineAreSaved()
+        Dim id As Integer = InsertOrder()
+        m_form = FormDriver.Open(Of OrdersAndDetails)()
+        Type("CommentTextBox", "edited")
+        FormDriver.TypeInCell(Grid, 0, "OrderQty", "9")
+        Assert.Empty(Save())
+
+        Dim ds As New AdventureWorksDataSet()
+        Call New SalesOrderHeaderTableAdapter().Fill(ds.SalesOrderHeader)
+        Call New SalesOrderDetailTableAdapter().Fill(ds.SalesOrderDetail)
+        Assert.Equal("edited", ds.SalesOrderHeader.FindBySalesOrderID(id).Comment)
+        Assert.Equal(CShort(9), ds.SalesOrderDetail.FindBySalesOrderIDLineNumber(id, 1).OrderQty)
+        Assert.Equal("edited", Text("CommentTextBox"))
+    End Sub
+
+    <Fact()> _
+    Public Sub SavingAnOrderChangedInTheDatabaseSinceItWasLoadedShowsUpdateFailed()
+        Dim id As Integer = InsertOrder()
+        m_form = FormDriver.Open(Of OrdersAndDetails)()
+        Dim headers As New SalesOrderHeaderTableAdapter()
+        Dim theirs As AdventureWorksDataSet.SalesOrderHeaderDataTable = headers.GetData()
+        theirs.FindBySalesOrderID(id).Comment = "theirs"
+        headers.Update(theirs)
+        Type("CommentTextBox", "mine")
+        Dim messages As List(Of String) = Save()
+        Assert.StartsWith("Update failed:" & vbCrLf, messages.Single())
+        Assert.Contains("Concurrency", messages.Single())
+        Assert.Equal("theirs", headers.GetData().FindBySalesOrderID(id).Comment)
+    End Sub
+
+    <Fact()> _
+    Public Sub DeleteAnsweredYesRemovesTheOrderAndItsLinesOnSave()
+        Dim id As Integer = InsertOrder()
+        m_form = FormDriver.Open(Of OrdersAndDetails)()
+        Dim questions As List(Of String) = FormDriver.Answering(DialogResult.Yes, Sub() Navigate("bindingNavigatorDeleteItem"))
+        Assert.Equal("Are you sure you want to delete this order?", questions.Single())
+        Assert.NotEqual(id.ToString(), Text("SalesOrderIDTextBox"))
+        Assert.Empty(Save())
+        Assert.Null(New SalesOrderHeaderTableAdapter().GetData().FindBySalesOrderID(id))
+        Assert.Null(New SalesOrderDetailTableAdapter().GetData().FindBySalesOrderIDLineNumber(id, 1))
+    End Sub
+
+    <Fact()> _
+    Public Sub DeleteAnsweredNoKeepsTheOrder()
+        Dim id As Integer = InsertOrder()
+        m_form = FormDriver.Open(Of OrdersAndDetails)()
+        FormDriver.Answering(DialogResult.No, Sub() Navigate("bindingNavigatorDeleteItem"))
+        Assert.Equal(id.ToString(), Text("SalesOrderIDTextBox"))
+        Assert.Equal(2, GridColumn("ProductID").Length)
+        Assert.Empty(Save())
+        Assert.NotNull(New SalesOrderHeaderTableAdapter().GetData().FindBySalesOrderID(id))
+    End Sub
+End Class
