@@ -22,8 +22,27 @@ Friend Module FormDriver
     ''' <summary>Clicks a grid cell and types into it with the X keyboard, as a user does.</summary>
     Friend Sub TypeInCell(ByVal grid As DataGridView, ByVal row As Integer, ByVal column As String, ByVal text As String)
         Dim cell As Drawing.Rectangle = grid.GetCellDisplayRectangle(grid.Columns(column).Index, row, True)
-        Dim point As Drawing.Point = grid.PointToScreen(New Drawing.Point(cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2))
-        Process.Start("xdotool", String.Format("mousemove --sync {0} {1} click 1 sleep 0.2 type ""{2}""", point.X, point.Y, text)).WaitForExit()
+        Xdotool(grid, New Drawing.Point(cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2), "click 1")
+        Xdotool(grid, Nothing, String.Format("type ""{0}""", text))
+    End Sub
+
+    ''' <summary>Clicks a field, types its new text over the old and moves on to the next field, as a user does.</summary>
+    Friend Sub TypeInField(ByVal form As Form, ByVal name As String, ByVal text As String)
+        Dim box As TextBox = Find(Of TextBox)(form, name)
+        Xdotool(box, New Drawing.Point(box.Width \ 2, box.Height \ 2), "click 1")
+        box.SelectAll()
+        Xdotool(box, Nothing, String.Format("type ""{0}""", text))
+        form.SelectNextControl(box, True, True, True, True)
+        Application.DoEvents()
+    End Sub
+
+    ' Runs an xdotool command, at a point of the control where one is given, and lets the form handle it.
+    Private Sub Xdotool(ByVal control As Control, ByVal point As Nullable(Of Drawing.Point), ByVal command As String)
+        If point.HasValue Then
+            Dim screen As Drawing.Point = control.PointToScreen(point.Value)
+            command = String.Format("mousemove --sync {0} {1} {2}", screen.X, screen.Y, command)
+        End If
+        Process.Start("xdotool", command).WaitForExit()
         For i As Integer = 1 To 20
             Application.DoEvents()
             Threading.Thread.Sleep(10)

@@ -29,12 +29,6 @@ Public Class FormTests
         Return FormDriver.Find(Of Control)(m_form, name).Text
     End Function
 
-    ' Types into a field as a user does: the field has the focus while its text changes.
-    Private Sub Type(ByVal name As String, ByVal value As String)
-        Dim box As TextBox = FormDriver.Find(Of TextBox)(m_form, name)
-        box.Focus()
-        box.Text = value
-    End Sub
 
     Private ReadOnly Property Grid() As DataGridView
         Get
@@ -80,7 +74,7 @@ Public Class FormTests
     Public Sub AnEditedFieldAndAnEditedLineAreSaved()
         Dim id As Integer = InsertOrder()
         m_form = FormDriver.Open(Of OrdersAndDetails)()
-        Type("CommentTextBox", "edited")
+        FormDriver.TypeInField(m_form, "CommentTextBox", "edited")
         FormDriver.TypeInCell(Grid, 0, "OrderQty", "9")
         Assert.Empty(Save())
 
@@ -100,7 +94,7 @@ Public Class FormTests
         Dim theirs As AdventureWorksDataSet.SalesOrderHeaderDataTable = headers.GetData()
         theirs.FindBySalesOrderID(id).Comment = "theirs"
         headers.Update(theirs)
-        Type("CommentTextBox", "mine")
+        FormDriver.TypeInField(m_form, "CommentTextBox", "mine")
         Dim messages As List(Of String) = Save()
         Assert.StartsWith("Update failed:" & vbCrLf, messages.Single())
         Assert.Contains("Concurrency", messages.Single())

@@ -244,13 +244,11 @@ Partial Class frmSQLX
         Me.bindingNavigatorAddNewItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
         Me.bindingNavigatorAddNewItem.Image = CType(resources.GetObject("bindingNavigatorAddNewItem.Image"), System.Drawing.Image)
         Me.bindingNavigatorAddNewItem.Name = "bindingNavigatorAddNewItem"
-        Me.bindingNavigatorAddNewItem.SettingsKey = "frmSQLX.bindingNavigatorAddNewItem"
         Me.bindingNavigatorAddNewItem.Text = "Add new"
         '
         'bindingNavigatorCountItem
         '
         Me.bindingNavigatorCountItem.Name = "bindingNavigatorCountItem"
-        Me.bindingNavigatorCountItem.SettingsKey = "Form1.bindingNavigatorCountItem"
         Me.bindingNavigatorCountItem.Text = "of {0}"
         Me.bindingNavigatorCountItem.ToolTipText = "Total number of items"
         '
@@ -259,7 +257,6 @@ Partial Class frmSQLX
         Me.bindingNavigatorDeleteItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
         Me.bindingNavigatorDeleteItem.Image = CType(resources.GetObject("bindingNavigatorDeleteItem.Image"), System.Drawing.Image)
         Me.bindingNavigatorDeleteItem.Name = "bindingNavigatorDeleteItem"
-        Me.bindingNavigatorDeleteItem.SettingsKey = "Form1.bindingNavigatorDeleteItem"
         Me.bindingNavigatorDeleteItem.Text = "Delete"
         '
         'bindingNavigatorMoveFirstItem
@@ -267,7 +264,6 @@ Partial Class frmSQLX
         Me.bindingNavigatorMoveFirstItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
         Me.bindingNavigatorMoveFirstItem.Image = CType(resources.GetObject("bindingNavigatorMoveFirstItem.Image"), System.Drawing.Image)
         Me.bindingNavigatorMoveFirstItem.Name = "bindingNavigatorMoveFirstItem"
-        Me.bindingNavigatorMoveFirstItem.SettingsKey = "Form1.bindingNavigatorMoveFirstItem"
         Me.bindingNavigatorMoveFirstItem.Text = "Move first"
         '
         'bindingNavigatorMovePreviousItem
@@ -275,19 +271,16 @@ Partial Class frmSQLX
         Me.bindingNavigatorMovePreviousItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
         Me.bindingNavigatorMovePreviousItem.Image = CType(resources.GetObject("bindingNavigatorMovePreviousItem.Image"), System.Drawing.Image)
         Me.bindingNavigatorMovePreviousItem.Name = "bindingNavigatorMovePreviousItem"
-        Me.bindingNavigatorMovePreviousItem.SettingsKey = "Form1.bindingNavigatorMovePreviousItem"
         Me.bindingNavigatorMovePreviousItem.Text = "Move previous"
         '
         'bindingNavigatorSeparator
         '
         Me.bindingNavigatorSeparator.Name = "bindingNavigatorSeparator"
-        Me.bindingNavigatorSeparator.SettingsKey = "Form1.bindingNavigatorSeparator"
         '
         'bindingNavigatorPositionItem
         '
         Me.bindingNavigatorPositionItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
         Me.bindingNavigatorPositionItem.Name = "bindingNavigatorPositionItem"
-        Me.bindingNavigatorPositionItem.SettingsKey = "Form1.bindingNavigatorPositionItem"
         Me.bindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 25)
         Me.bindingNavigatorPositionItem.Text = "0"
         Me.bindingNavigatorPositionItem.ToolTipText = "Current position"
@@ -295,14 +288,12 @@ Partial Class frmSQLX
         'bindingNavigatorSeparator1
         '
         Me.bindingNavigatorSeparator1.Name = "bindingNavigatorSeparator1"
-        Me.bindingNavigatorSeparator1.SettingsKey = "Form1.bindingNavigatorSeparator1"
         '
         'bindingNavigatorMoveNextItem
         '
         Me.bindingNavigatorMoveNextItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
         Me.bindingNavigatorMoveNextItem.Image = CType(resources.GetObject("bindingNavigatorMoveNextItem.Image"), System.Drawing.Image)
         Me.bindingNavigatorMoveNextItem.Name = "bindingNavigatorMoveNextItem"
-        Me.bindingNavigatorMoveNextItem.SettingsKey = "Form1.bindingNavigatorMoveNextItem"
         Me.bindingNavigatorMoveNextItem.Text = "Move next"
         '
         'bindingNavigatorMoveLastItem
@@ -310,20 +301,17 @@ Partial Class frmSQLX
         Me.bindingNavigatorMoveLastItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
         Me.bindingNavigatorMoveLastItem.Image = CType(resources.GetObject("bindingNavigatorMoveLastItem.Image"), System.Drawing.Image)
         Me.bindingNavigatorMoveLastItem.Name = "bindingNavigatorMoveLastItem"
-        Me.bindingNavigatorMoveLastItem.SettingsKey = "Form1.bindingNavigatorMoveLastItem"
         Me.bindingNavigatorMoveLastItem.Text = "Move last"
         '
         'bindingNavigatorSeparator2
         '
         Me.bindingNavigatorSeparator2.Name = "bindingNavigatorSeparator2"
-        Me.bindingNavigatorSeparator2.SettingsKey = "Form1.bindingNavigatorSeparator2"
         '
         'bindingNavigatorSaveItem
         '
         Me.bindingNavigatorSaveItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
         Me.bindingNavigatorSaveItem.Image = CType(resources.GetObject("bindingNavigatorSaveItem.Image"), System.Drawing.Image)
         Me.bindingNavigatorSaveItem.Name = "bindingNavigatorSaveItem"
-        Me.bindingNavigatorSaveItem.SettingsKey = "Form1.bindingNavigatorSaveItem"
         Me.bindingNavigatorSaveItem.Text = "Save Data"
         '
         'CustomerIDTextBox

@@ -45,12 +45,53 @@ Public Class frmSQLX
         Me.OrdersTableAdapter.Fill(Me.NorthwindDataSet.Orders)
         '. Customers.
         Me.CustomersTableAdapter.Fill(Me.NorthwindDataSet.Customers)
+        ' Under Mono, BindingSources chained through a relation lose it in InitializeComponent and
+        ' fail when the parent moves to a row without children: the orders and the lines are bound
+        ' to their tables and follow the current customer and order through a filter instead. The
+        ' grids' new-row placeholder goes: Mono adds a row for it whenever a grid's list is empty.
+        Me.OrdersBindingSource.DataSource = Me.NorthwindDataSet.Orders
+        Me.Order_DetailsBindingSource.DataSource = Me.NorthwindDataSet.Order_Details
+        Me.OrdersDataGridView.AllowUserToAddRows = False
+        Me.Order_DetailsDataGridView.AllowUserToAddRows = False
+        Me.OrdersDataGridView.DataSource = Nothing
+        Me.OrdersDataGridView.DataSource = Me.OrdersBindingSource
+        Me.Order_DetailsDataGridView.DataSource = Nothing
+        Me.Order_DetailsDataGridView.DataSource = Me.Order_DetailsBindingSource
+        AddHandler Me.CustomersBindingSource.CurrentChanged, AddressOf Me.CustomersBindingSource_CurrentChanged
+        AddHandler Me.OrdersBindingSource.CurrentChanged, AddressOf Me.OrdersBindingSource_CurrentChanged
+        Me.CustomersBindingSource_CurrentChanged(Me, EventArgs.Empty)
+        ' Mono's AddNew leaves the current row where it was: the navigator moves to the new customer here.
+        AddHandler Me.CustomersBindingSource.ListChanged, AddressOf Me.CustomersBindingSource_ListChanged
+    End Sub
+
+    Private Sub CustomersBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        FollowParent(Me.OrdersBindingSource, Me.CustomersBindingSource, "CustomerID")
+    End Sub
+
+    Private Sub OrdersBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        FollowParent(Me.Order_DetailsBindingSource, Me.OrdersBindingSource, "OrderID")
+    End Sub
+
+    Private Sub CustomersBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then Me.CustomersBindingSource.Position = e.NewIndex
+    End Sub
+
+    ' Shows the child rows whose column holds the key of the parent's current row.
+    Private Shared Sub FollowParent(ByVal child As BindingSource, ByVal parent As BindingSource, ByVal column As String)
+        Dim current As DataRowView = TryCast(parent.Current, DataRowView)
+        Dim filter As String = column & " IS NULL"
+        If current IsNot Nothing AndAlso Not current.Row.IsNull(column) Then
+            filter = column & " = '" & current(column).ToString().Replace("'", "''") & "'"
+        End If
+        child.Filter = filter
     End Sub
 
     Private Sub bindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bindingNavigatorSaveItem.Click
         '. Save Customers Changes.
+        Me.ValidateChildren()
         Me.CustomersBindingSource.EndEdit()
-        ' EndEdit must come first so the edit in progress reaches the row. Only Customers is
+        ' EndEdit must come first so the edit in progress reaches the row (ValidateChildren
+        ' before it, as Mono's EndEdit does not take the field being typed). Only Customers is
         ' written back; edits in the order grids are never saved.
         Me.CustomersTableAdapter.Update(Me.NorthwindDataSet.Customers)
     End Sub
