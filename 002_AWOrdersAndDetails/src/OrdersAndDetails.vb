@@ -5,8 +5,8 @@ Public Class OrdersAndDetails
             Me.Cursor = Cursors.WaitCursor
             Application.DoEvents()
             ' Commit pending edits in the bound fields and the grid so that Update sees the value
-            ' still being typed (ValidateChildren hands it to its binding: Mono's EndEdit does not); the grid
-            ' first, so that the cell being typed is in its row before the row is ended.
+            ' still being typed (ValidateChildren hands a field's text to its binding, as Mono's
+            ' EndEdit does not); the grid first, so that its cell is in the row before the row ends.
             Me.ValidateChildren()
             Me.SalesOrderDetailDataGridView.EndEdit()
             Me.SalesOrderDetailBindingSource.EndEdit()
