@@ -66,6 +66,8 @@ Public Class frmSQLX
 
     Private Sub CustomersBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         FollowParent(Me.OrdersBindingSource, Me.CustomersBindingSource, "CustomerID")
+        ' Mono raises no CurrentChanged for orders that become none: the lines follow here too.
+        FollowParent(Me.Order_DetailsBindingSource, Me.OrdersBindingSource, "OrderID")
     End Sub
 
     Private Sub OrdersBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs)

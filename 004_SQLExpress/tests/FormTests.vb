@@ -98,6 +98,11 @@ Public Class FormTests
         Assert.Equal("ANATR", Text("CustomerIDTextBox"))
         Assert.Equal(New String() {"10308"}, Column("OrdersDataGridView", "OrderID"))
         Assert.Equal(New String() {"69", "70"}, Column("Order_DetailsDataGridView", "ProductID"))
+        GoToCustomer("BERGS")
+        Assert.Empty(Column("OrdersDataGridView", "OrderID"))
+        Assert.Empty(Column("Order_DetailsDataGridView", "ProductID"))
+        Navigate("bindingNavigatorMoveFirstItem")
+        Assert.Equal(New String() {"10643", "10692"}, Column("OrdersDataGridView", "OrderID"))
     End Sub
 
     <Fact()> _

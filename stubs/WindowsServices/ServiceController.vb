@@ -4,7 +4,6 @@
 Namespace System.ServiceProcess
 
     Public Enum ServiceControllerStatus
-        Stopped = 1
         Running = 4
     End Enum
 
