@@ -4,7 +4,7 @@
 set -o pipefail
 cd "$(dirname "$0")"
 dotnet build AllParts.slnx -nologo -v q || exit 1
-runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+runner=$(ls "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 export MONO_IOMAP=all
 passed=0; failed=0
 for dll in */tests/bin/Debug/*.Tests.dll; do
