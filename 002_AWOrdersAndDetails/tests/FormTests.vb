@@ -1,7 +1,6 @@
 Imports AWOrdersAndDetails.AdventureWorksDataSetTableAdapters
 
 ''' <summary>Jobs B1 to B5 through the OrdersAndDetails form, against the SQL Server stand-in.</summary>
-<Collection("Forms")> _
 Public Class FormTests
     Implements IDisposable
 

@@ -1,2 +1,0 @@
-' The forms and the database are shared: one test at a time.
-<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
