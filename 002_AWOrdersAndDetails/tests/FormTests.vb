@@ -64,17 +64,26 @@ Public Class FormTests
         Assert.Equal("43659", Text("SalesOrderIDTextBox"))
         Assert.Equal("$24,643.94", Text("SubTotalTextBox"))
         Assert.Equal(New String() {"776", "777", "778"}, GridColumn("ProductID"))
+        FormDriver.ClickCell(Grid, 2, "LineNumber")
         Navigate("bindingNavigatorMovePreviousItem")
         Assert.Equal("43660", Text("SalesOrderIDTextBox"))
         Assert.Equal(New String() {"762", "758"}, GridColumn("ProductID"))
     End Sub
 
     <Fact()> _
-    Public Sub AnEditedFieldAndAnEditedLineAreSaved()
+    Public Sub EditedAndAddedLinesAndAnEditedFieldAreSavedAndTheLinesFollowAfterward()
         Dim id As Integer = InsertOrder()
         m_form = FormDriver.Open(Of OrdersAndDetails)()
-        FormDriver.TypeInField(m_form, "CommentTextBox", "edited")
         FormDriver.TypeInCell(Grid, 0, "OrderQty", "9")
+        ' A line added with the last line current, and after the Save one with the first line current.
+        FormDriver.ClickCell(Grid, 1, "LineNumber")
+        FormDriver.TypeInCell(Grid, Grid.RowCount - 1, "LineNumber", "3", "5", "712", "1", "8.99", "0")
+        ' Saved right after typing, with the field not left.
+        FormDriver.TypeInField(m_form, "CommentTextBox", "edited", False)
+        Assert.Empty(Save())
+        Assert.Equal(New String() {"707", "708", "712"}, GridColumn("ProductID"))
+        FormDriver.TypeInCell(Grid, Grid.RowCount - 1, "LineNumber", "4", "1", "713", "1", "5", "0.1")
+        Navigate("bindingNavigatorMoveNextItem")
         Assert.Empty(Save())
 
         Dim ds As New AdventureWorksDataSet()
@@ -82,7 +91,13 @@ Public Class FormTests
         Call New SalesOrderDetailTableAdapter().Fill(ds.SalesOrderDetail)
         Assert.Equal("edited", ds.SalesOrderHeader.FindBySalesOrderID(id).Comment)
         Assert.Equal(CShort(9), ds.SalesOrderDetail.FindBySalesOrderIDLineNumber(id, 1).OrderQty)
+        Dim added As AdventureWorksDataSet.SalesOrderDetailRow = ds.SalesOrderDetail.FindBySalesOrderIDLineNumber(id, 3)
+        Assert.Equal(8.99D, added.UnitPrice)
+        Assert.NotEqual(Guid.Empty, added.rowguid)
+        Assert.Equal(Today, added.ModifiedDate.Date)
+        Assert.Equal(713, ds.SalesOrderDetail.FindBySalesOrderIDLineNumber(id, 4).ProductID)
         Assert.Equal("edited", Text("CommentTextBox"))
+        Assert.Equal(New String() {"707", "708", "712", "713"}, GridColumn("ProductID"))
     End Sub
 
     <Fact()> _
