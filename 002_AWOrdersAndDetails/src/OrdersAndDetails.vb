@@ -122,6 +122,16 @@ Public Class OrdersAndDetails
         End If
     End Sub
 
+    Private Sub bindingNavigatorMoveItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bindingNavigatorMoveFirstItem.Click, bindingNavigatorMovePreviousItem.Click, bindingNavigatorMoveNextItem.Click, bindingNavigatorMoveLastItem.Click, bindingNavigatorAddNewItem.Click
+        ' Mono's CurrencyManager changes the row without taking the text still being typed in a field
+        ' (.NET's EndCurrentEdit takes it first): it goes to its row here, before the navigator moves.
+        If Me.ActiveControl IsNot Nothing Then
+            For Each fieldBinding As Binding In Me.ActiveControl.DataBindings
+                fieldBinding.WriteValue()
+            Next
+        End If
+    End Sub
+
     Private Sub bindingNavigatorDeleteItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bindingNavigatorDeleteItem.Click
         Dim intResult As MsgBoxResult
         intResult = MsgBox("Are you sure you want to delete this order?", _

@@ -81,22 +81,23 @@ Public Class FormTests
         ' Saved right after typing, with the field not left.
         FormDriver.TypeInField(m_form, "CommentTextBox", "edited", False)
         Assert.Empty(Save())
+        Assert.Equal("edited", Text("CommentTextBox"))
         Assert.Equal(New String() {"707", "708", "712"}, GridColumn("ProductID"))
         FormDriver.TypeInCell(Grid, Grid.RowCount - 1, "LineNumber", "4", "1", "713", "1", "5", "0.1")
+        FormDriver.TypeInField(m_form, "CommentTextBox", "moved on", False)
         Navigate("bindingNavigatorMoveNextItem")
         Assert.Empty(Save())
 
         Dim ds As New AdventureWorksDataSet()
         Call New SalesOrderHeaderTableAdapter().Fill(ds.SalesOrderHeader)
         Call New SalesOrderDetailTableAdapter().Fill(ds.SalesOrderDetail)
-        Assert.Equal("edited", ds.SalesOrderHeader.FindBySalesOrderID(id).Comment)
+        Assert.Equal("moved on", ds.SalesOrderHeader.FindBySalesOrderID(id).Comment)
         Assert.Equal(CShort(9), ds.SalesOrderDetail.FindBySalesOrderIDLineNumber(id, 1).OrderQty)
         Dim added As AdventureWorksDataSet.SalesOrderDetailRow = ds.SalesOrderDetail.FindBySalesOrderIDLineNumber(id, 3)
         Assert.Equal(8.99D, added.UnitPrice)
         Assert.NotEqual(Guid.Empty, added.rowguid)
         Assert.Equal(Today, added.ModifiedDate.Date)
         Assert.Equal(713, ds.SalesOrderDetail.FindBySalesOrderIDLineNumber(id, 4).ProductID)
-        Assert.Equal("edited", Text("CommentTextBox"))
         Assert.Equal(New String() {"707", "708", "712", "713"}, GridColumn("ProductID"))
     End Sub
 

@@ -88,6 +88,16 @@ Public Class frmSQLX
         child.Filter = filter
     End Sub
 
+    Private Sub bindingNavigatorMoveItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bindingNavigatorMoveFirstItem.Click, bindingNavigatorMovePreviousItem.Click, bindingNavigatorMoveNextItem.Click, bindingNavigatorMoveLastItem.Click, bindingNavigatorAddNewItem.Click
+        ' Mono's CurrencyManager changes the row without taking the text still being typed in a field
+        ' (.NET's EndCurrentEdit takes it first): it goes to its row here, before the navigator moves.
+        If Me.ActiveControl IsNot Nothing Then
+            For Each fieldBinding As Binding In Me.ActiveControl.DataBindings
+                fieldBinding.WriteValue()
+            Next
+        End If
+    End Sub
+
     Private Sub bindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bindingNavigatorSaveItem.Click
         '. Save Customers Changes.
         Me.ValidateChildren()

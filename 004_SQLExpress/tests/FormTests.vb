@@ -112,7 +112,8 @@ Public Class FormTests
         GoToCustomer("AROUT")
         Navigate("bindingNavigatorDeleteItem")
         GoToCustomer("ANTON")
-        FormDriver.TypeInField(m_form, "CompanyNameTextBox", "Antonio Moreno e Hijos")
+        ' Add new clicked right after typing, with the field not left.
+        FormDriver.TypeInField(m_form, "CompanyNameTextBox", "Antonio Moreno e Hijos", False)
         Navigate("bindingNavigatorAddNewItem")
         FormDriver.TypeInField(m_form, "CustomerIDTextBox", added)
         FormDriver.TypeInField(m_form, "CompanyNameTextBox", "Test Company")
