@@ -71,8 +71,11 @@ Public Class OrdersAndDetails
     ''' </summary>
     Private Sub SalesOrderHeaderBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim header As DataRowView = TryCast(Me.SalesOrderHeaderBindingSource.Current, DataRowView)
-        ' The cell being typed goes to its line before the lines are listed anew.
+        ' The cell being typed goes to its line, and a line being added is ended under its own order,
+        ' before the lines are listed anew (Mono's DataView keeps a line not ended through the filter
+        ' change, under the next order, where Save would end another line and the refill drop it).
         Me.SalesOrderDetailDataGridView.EndEdit()
+        Me.SalesOrderDetailBindingSource.EndEdit()
         ' Mono's grid starts a line on its new-row placeholder while its rows are listed anew: the
         ' placeholder is off until they are listed.
         Me.SalesOrderDetailDataGridView.AllowUserToAddRows = False

@@ -72,6 +72,11 @@ Public Class FormTests
 
     <Fact()> _
     Public Sub EditedAndAddedLinesAndAnEditedFieldAreSavedAndTheLinesFollowAfterward()
+        ' The order after the new one has four lines, more than the new one has when it moves on.
+        Dim older As Integer = InsertOrder()
+        For line As Byte = 3 To 4
+            Call New SalesOrderDetailTableAdapter().Insert(older, line, "L" & line, 1, 706 + line, 1, 20D, 0D, 20D, Guid.NewGuid(), #7/3/2001#)
+        Next
         Dim id As Integer = InsertOrder()
         m_form = FormDriver.Open(Of OrdersAndDetails)()
         FormDriver.TypeInCell(Grid, 0, "OrderQty", "9")
@@ -86,6 +91,7 @@ Public Class FormTests
         FormDriver.TypeInCell(Grid, Grid.RowCount - 1, "LineNumber", "4", "1", "713", "1", "5", "0.1")
         FormDriver.TypeInField(m_form, "CommentTextBox", "moved on", False)
         Navigate("bindingNavigatorMoveNextItem")
+        Assert.Equal(New String() {"707", "708", "709", "710"}, GridColumn("ProductID"))
         Assert.Empty(Save())
 
         Dim ds As New AdventureWorksDataSet()
