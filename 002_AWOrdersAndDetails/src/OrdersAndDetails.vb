@@ -16,9 +16,11 @@ Public Class OrdersAndDetails
             Me.SalesOrderDetailDataGridView.EndEdit()
             Me.SalesOrderDetailBindingSource.EndEdit()
             Me.SalesOrderHeaderBindingSource.EndEdit()
-            ' Line items are written before their headers.
-            Me.SalesOrderDetailTableAdapter.Update(Me.AdventureWorksDataSet.SalesOrderDetail)
+            ' Deleted line items are written before their headers, the others after them (a new
+            ' order's lines need their header stored).
+            Me.SalesOrderDetailTableAdapter.Update(Me.AdventureWorksDataSet.SalesOrderDetail.Select("", "", DataViewRowState.Deleted))
             Me.SalesOrderHeaderTableAdapter.Update(Me.AdventureWorksDataSet.SalesOrderHeader)
+            Me.SalesOrderDetailTableAdapter.Update(Me.AdventureWorksDataSet.SalesOrderDetail)
             Application.DoEvents()
             ' Reload both tables after saving so the screen shows rows as they are now stored. The
             ' lines are listed once both are in (no placeholder in the grid meanwhile, under Mono).

@@ -108,6 +108,22 @@ Public Class FormTests
     End Sub
 
     <Fact()> _
+    Public Sub ANewOrderAndItsLineAreSaved()
+        m_form = FormDriver.Open(Of OrdersAndDetails)()
+        Dim ds As AdventureWorksDataSet = CType(CType(CType(Grid.DataSource, BindingSource).DataSource, DataTable).DataSet, AdventureWorksDataSet)
+        Dim comment As String = "new " & Guid.NewGuid().ToString()
+        Dim order As AdventureWorksDataSet.SalesOrderHeaderRow = ds.SalesOrderHeader.AddSalesOrderHeaderRow(1, #7/4/2001#, #7/16/2001#, _
+            #7/11/2001#, 1, False, "SO-N", "PO-N", "10-4030-000003", 3, 3, 279, 1, 920, 920, 1, 1, "A", 1, 10D, 1D, 1D, 12D, comment, Guid.NewGuid(), Today)
+        ds.SalesOrderDetail.AddSalesOrderDetailRow(order, 1, Nothing, 2, 707, 1, 5D, 0D, 10D, Guid.NewGuid(), Today)
+        Assert.Empty(Save())
+        Dim id As Integer = (From h As AdventureWorksDataSet.SalesOrderHeaderRow In New SalesOrderHeaderTableAdapter().GetData() _
+                             Where Not h.IsCommentNull() AndAlso h.Comment = comment Select h.SalesOrderID).Single()
+        Dim line As AdventureWorksDataSet.SalesOrderDetailRow = New SalesOrderDetailTableAdapter().GetData().FindBySalesOrderIDLineNumber(id, 1)
+        Assert.Equal(707, line.ProductID)
+        Assert.Equal(10D, line.LineTotal)
+    End Sub
+
+    <Fact()> _
     Public Sub SavingAnOrderChangedInTheDatabaseSinceItWasLoadedShowsUpdateFailed()
         Dim id As Integer = InsertOrder()
         m_form = FormDriver.Open(Of OrdersAndDetails)()

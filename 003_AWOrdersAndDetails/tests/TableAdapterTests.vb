@@ -66,6 +66,7 @@ Public Class TableAdapterTests
         Assert.Equal(7.25D, stored.SalesOrderHeader.FindBySalesOrderID(id).Freight)
         Assert.Equal("TRACK", lines.Single().CarrierTrackingNumber)
         Assert.Equal(CByte(2), lines.Single().LineNumber)
+        Assert.Equal(15D, lines.Single().LineTotal)
     End Sub
 
     <Fact()> _

@@ -29,11 +29,15 @@ Public Class frmSQLX
         ' MyString stays Nothing for a running instance, so no box appears.
         If Not (MyString Is Nothing) Then MsgBox(MyString, MsgBoxStyle.Information, "MSSQL$SQLEXPRESS Instance Problem")
 
-        ' 1=stopped or 4=running
+        ' 1=stopped or 4=running; 2, 3, 5 and 6 are a start, stop, continue or pause under way, 7=paused
         If objWMistate IsNot Nothing AndAlso CUInt(objWMistate) <> 4 Then
-            ' Runs for every state except 4, including states that showed no message above.
-            scSQLX.Start()
             Dim objTimeSpan As New TimeSpan(0, 0, 30)
+            ' Only a stopped service starts and a paused one continues: a stop or a pause under way
+            ' is waited for first, and a start or a continue under way is left to end.
+            If CUInt(objWMistate) = 3 Then scSQLX.WaitForStatus(ServiceControllerStatus.Stopped, objTimeSpan)
+            If CUInt(objWMistate) = 6 Then scSQLX.WaitForStatus(ServiceControllerStatus.Paused, objTimeSpan)
+            If CUInt(objWMistate) = 1 OrElse CUInt(objWMistate) = 3 Then scSQLX.Start()
+            If CUInt(objWMistate) >= 6 Then scSQLX.Continue()
             ' WaitForStatus throws if the service is not Running within 30 seconds, so the fills
             ' below run only after a successful start.
             scSQLX.WaitForStatus(ServiceControllerStatus.Running, objTimeSpan)

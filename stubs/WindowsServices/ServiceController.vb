@@ -1,10 +1,13 @@
 ' Stand-in for the service control manager's System.ServiceProcess.ServiceController: Start
 ' launches the registered start command of the service, detached, and WaitForStatus polls its port
-' (see ServiceRegistry.vb).
+' (see ServiceRegistry.vb): a service here is running or stopped, never paused, so Continue has
+' nothing to do.
 Namespace System.ServiceProcess
 
     Public Enum ServiceControllerStatus
+        Stopped = 1
         Running = 4
+        Paused = 7
     End Enum
 
     Public Class TimeoutException
@@ -30,6 +33,10 @@ Namespace System.ServiceProcess
             Dim shell As New Diagnostics.ProcessStartInfo("setsid", "/bin/sh -c """ & service.StartCommand.Replace("""", "\""") & " > /dev/null 2>&1 < /dev/null &""")
             shell.UseShellExecute = False
             Diagnostics.Process.Start(shell).WaitForExit()
+        End Sub
+
+        Public Sub [Continue]()
+            Registered()
         End Sub
 
         Public Sub WaitForStatus(ByVal desiredStatus As ServiceControllerStatus, ByVal timeout As TimeSpan)

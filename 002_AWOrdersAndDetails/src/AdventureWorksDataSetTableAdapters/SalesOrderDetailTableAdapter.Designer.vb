@@ -208,9 +208,9 @@ Namespace AdventureWorksDataSetTableAdapters
             Me.m_adapter.InsertCommand.Connection = Me.Connection
             Me.m_adapter.InsertCommand.CommandText = "INSERT INTO [Sales].[SalesOrderDetail] ([SalesOrderID], [LineNumber], [CarrierTra"& _ 
                 "ckingNumber], [OrderQty], [ProductID], [SpecialOfferID], [UnitPrice], [UnitPrice"& _ 
-                "Discount], [rowguid], [ModifiedDate]) VALUES (@SalesOrderID, @LineNumber, @Carri"& _ 
+                "Discount], [LineTotal], [rowguid], [ModifiedDate]) VALUES (@SalesOrderID, @LineNumber, @Carri"& _ 
                 "erTrackingNumber, @OrderQty, @ProductID, @SpecialOfferID, @UnitPrice, @UnitPrice"& _ 
-                "Discount, @rowguid, @ModifiedDate)"
+                "Discount, @LineTotal, @rowguid, @ModifiedDate)"
             Me.m_adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me.m_adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SalesOrderID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "SalesOrderID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me.m_adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LineNumber", Global.System.Data.SqlDbType.TinyInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LineNumber", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -228,7 +228,7 @@ Namespace AdventureWorksDataSetTableAdapters
             Me.m_adapter.UpdateCommand.CommandText = "UPDATE [Sales].[SalesOrderDetail] SET [SalesOrderID] = @SalesOrderID, [LineNumber"& _ 
                 "] = @LineNumber, [CarrierTrackingNumber] = @CarrierTrackingNumber, [OrderQty] = "& _ 
                 "@OrderQty, [ProductID] = @ProductID, [SpecialOfferID] = @SpecialOfferID, [UnitPr"& _ 
-                "ice] = @UnitPrice, [UnitPriceDiscount] = @UnitPriceDiscount, [rowguid] = @rowgui"& _ 
+                "ice] = @UnitPrice, [UnitPriceDiscount] = @UnitPriceDiscount, [LineTotal] = @LineTotal, [rowguid] = @rowgui"& _ 
                 "d, [ModifiedDate] = @ModifiedDate WHERE (([SalesOrderID] = @Original_SalesOrderI"& _ 
                 "D) AND ([LineNumber] = @Original_LineNumber) AND ((@IsNull_CarrierTrackingNumber"& _ 
                 " = 1 AND [CarrierTrackingNumber] IS NULL) OR ([CarrierTrackingNumber] = @Origina"& _ 

@@ -202,9 +202,9 @@ Namespace AdventureWorksDataSetTableAdapters
             Me.m_adapter.InsertCommand.Connection = Me.Connection
             Me.m_adapter.InsertCommand.CommandText = "INSERT INTO [Sales].[SalesOrderDetail] ([SalesOrderID], [LineNumber], [CarrierTr"& _ 
                 "ackingNumber], [OrderQty], [ProductID], [SpecialOfferID], [UnitPrice], [UnitPric"& _ 
-                "eDiscount], [rowguid], [ModifiedDate]) VALUES (@SalesOrderID, @LineNumber, @Carr"& _ 
+                "eDiscount], [LineTotal], [rowguid], [ModifiedDate]) VALUES (@SalesOrderID, @LineNumber, @Carr"& _ 
                 "ierTrackingNumber, @OrderQty, @ProductID, @SpecialOfferID, @UnitPrice, @UnitPric"& _ 
-                "eDiscount, @rowguid, @ModifiedDate)"
+                "eDiscount, @LineTotal, @rowguid, @ModifiedDate)"
             Me.m_adapter.InsertCommand.CommandType = System.Data.CommandType.Text
             Me.m_adapter.InsertCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@SalesOrderID", System.Data.SqlDbType.Int, 0, System.Data.ParameterDirection.Input, 0, 0, "SalesOrderID", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me.m_adapter.InsertCommand.Parameters.Add(New System.Data.SqlClient.SqlParameter("@LineNumber", System.Data.SqlDbType.TinyInt, 0, System.Data.ParameterDirection.Input, 0, 0, "LineNumber", System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -222,7 +222,7 @@ Namespace AdventureWorksDataSetTableAdapters
             Me.m_adapter.UpdateCommand.CommandText = "UPDATE [Sales].[SalesOrderDetail] SET [SalesOrderID] = @SalesOrderID, [LineNumbe"& _ 
                 "r] = @LineNumber, [CarrierTrackingNumber] = @CarrierTrackingNumber, [OrderQty] ="& _ 
                 " @OrderQty, [ProductID] = @ProductID, [SpecialOfferID] = @SpecialOfferID, [UnitPr"& _ 
-                "ice] = @UnitPrice, [UnitPriceDiscount] = @UnitPriceDiscount, [rowguid] = @rowgui"& _ 
+                "ice] = @UnitPrice, [UnitPriceDiscount] = @UnitPriceDiscount, [LineTotal] = @LineTotal, [rowguid] = @rowgui"& _ 
                 "d, [ModifiedDate] = @ModifiedDate WHERE (([SalesOrderID] = @Original_SalesOrderI"& _ 
                 "D) AND ([LineNumber] = @Original_LineNumber) AND ((@IsNull_CarrierTrackingNumber"& _ 
                 " = 1 AND [CarrierTrackingNumber] IS NULL) OR ([CarrierTrackingNumber] = @Origina"& _ 
