@@ -349,15 +349,13 @@ Namespace AdventureWorksDataSetTableAdapters
             Me.m_adapter.UpdateCommand.Connection = Me.Connection
             Me.m_adapter.UpdateCommand.CommandText = "UPDATE [Sales].[SalesOrderHeader] SET [RevisionNumber] = @RevisionNumber, [Order"& _ 
                 "Date] = @OrderDate, [DueDate] = @DueDate, [ShipDate] = @ShipDate, [Status] = @St"& _ 
-                "atus, [OnlineOrderFlag] = @OnlineOrderFlag, [SalesOrderNumber] = @SalesOrderNumb"& _ 
-                "er, [PurchaseOrderNumber] = @PurchaseOrd"& _ 
+                "atus, [OnlineOrderFlag] = @OnlineOrderFlag, [SalesOrderNumber] = @SalesOrderNumber, [PurchaseOrderNumber] = @PurchaseOrd"& _ 
                 "erNumber, [AccountNumber] = @AccountNumber, [CustomerID] = @CustomerID, [Contact"& _ 
                 "ID] = @ContactID, [SalesPersonID] = @SalesPersonID, [TerritoryID] = @TerritoryID"& _ 
                 ", [BillToAddressID] = @BillToAddressID, [ShipToAddressID] = @ShipToAddressID, [Sh"& _ 
                 "ipMethodID] = @ShipMethodID, [CreditCardID] = @CreditCardID, [CreditCardApprovalC"& _ 
                 "ode] = @CreditCardApprovalCode, [CurrencyRateID] = @CurrencyRateID, [SubTotal] = "& _ 
-                "@SubTotal, [TaxAmt] = @TaxAmt, [Freight] = @Freight, [TotalDue] = @TotalDue, [Comm"& _ 
-                "ent] = @Comment, [rowgu"& _ 
+                "@SubTotal, [TaxAmt] = @TaxAmt, [Freight] = @Freight, [TotalDue] = @TotalDue, [Comment] = @Comment, [rowgu"& _ 
                 "id] = @rowguid, [ModifiedDate] = @ModifiedDate WHERE (([SalesOrderID] = @Origina"& _ 
                 "l_SalesOrderID) AND ([RevisionNumber] = @Original_RevisionNumber) AND ([OrderDate"& _ 
                 "] = @Original_OrderDate) AND ([DueDate] = @Original_DueDate) AND ((@IsNull_ShipDa"& _ 

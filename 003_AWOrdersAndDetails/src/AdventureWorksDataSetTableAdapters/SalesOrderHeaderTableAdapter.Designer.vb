@@ -343,15 +343,13 @@ Namespace AdventureWorksDataSetTableAdapters
             Me.m_adapter.UpdateCommand.Connection = Me.Connection
             Me.m_adapter.UpdateCommand.CommandText = "UPDATE [Sales].[SalesOrderHeader] SET [RevisionNumber] = @RevisionNumber, [Order"& _ 
                 "Date] = @OrderDate, [DueDate] = @DueDate, [ShipDate] = @ShipDate, [Status] = @St"& _ 
-                "atus, [OnlineOrderFlag] = @OnlineOrderFlag, [SalesOrderNumber] = @SalesOrderNumb"& _ 
-                "er, [PurchaseOrderNumber] = @PurchaseOrd"& _ 
+                "atus, [OnlineOrderFlag] = @OnlineOrderFlag, [SalesOrderNumber] = @SalesOrderNumber, [PurchaseOrderNumber] = @PurchaseOrd"& _ 
                 "erNumber, [AccountNumber] = @AccountNumber, [CustomerID] = @CustomerID, [Contact"& _ 
                 "ID] = @ContactID, [SalesPersonID] = @SalesPersonID, [TerritoryID] = @TerritoryID"& _ 
                 ", [BillToAddressID] = @BillToAddressID, [ShipToAddressID] = @ShipToAddressID, [S"& _ 
                 "hipMethodID] = @ShipMethodID, [CreditCardID] = @CreditCardID, [CreditCardApproval"& _ 
                 "Code] = @CreditCardApprovalCode, [CurrencyRateID] = @CurrencyRateID, [SubTotal] ="& _ 
-                " @SubTotal, [TaxAmt] = @TaxAmt, [Freight] = @Freight, [TotalDue] = @TotalDue, [Com"& _ 
-                "ment] = @Comment, [rowg"& _ 
+                " @SubTotal, [TaxAmt] = @TaxAmt, [Freight] = @Freight, [TotalDue] = @TotalDue, [Comment] = @Comment, [rowg"& _ 
                 "uid] = @rowguid, [ModifiedDate] = @ModifiedDate WHERE (([SalesOrderID] = @Origin"& _ 
                 "al_SalesOrderID) AND ([RevisionNumber] = @Original_RevisionNumber) AND ([OrderDat"& _ 
                 "e] = @Original_OrderDate) AND ([DueDate] = @Original_DueDate) AND ((@IsNull_Ship"& _ 
