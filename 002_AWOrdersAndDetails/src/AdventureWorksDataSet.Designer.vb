@@ -363,18 +363,7 @@ Public Class AdventureWorksDataSet
         
         Public Overloads Function AddSalesOrderDetailRow(ByVal parentSalesOrderHeaderRowByFK_SalesOrderDetail_SalesOrderHeader_SalesOrderID As SalesOrderHeaderRow, ByVal LineNumber As Byte, ByVal CarrierTrackingNumber As String, ByVal OrderQty As Short, ByVal ProductID As Integer, ByVal SpecialOfferID As Integer, ByVal UnitPrice As Decimal, ByVal UnitPriceDiscount As Decimal, ByVal LineTotal As Decimal, ByVal rowguid As System.Guid, ByVal ModifiedDate As Date) As SalesOrderDetailRow
             Dim rowSalesOrderDetailRow As SalesOrderDetailRow = CType(Me.NewRow,SalesOrderDetailRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing}
-            columnValuesArray(0) = parentSalesOrderHeaderRowByFK_SalesOrderDetail_SalesOrderHeader_SalesOrderID(0)
-            columnValuesArray(1) = LineNumber
-            columnValuesArray(2) = CarrierTrackingNumber
-            columnValuesArray(3) = OrderQty
-            columnValuesArray(4) = ProductID
-            columnValuesArray(5) = SpecialOfferID
-            columnValuesArray(6) = UnitPrice
-            columnValuesArray(7) = UnitPriceDiscount
-            columnValuesArray(8) = LineTotal
-            columnValuesArray(9) = rowguid
-            columnValuesArray(10) = ModifiedDate
+            Dim columnValuesArray() As Object = New Object() {parentSalesOrderHeaderRowByFK_SalesOrderDetail_SalesOrderHeader_SalesOrderID(0), LineNumber, CarrierTrackingNumber, OrderQty, ProductID, SpecialOfferID, UnitPrice, UnitPriceDiscount, LineTotal, rowguid, ModifiedDate}
             rowSalesOrderDetailRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowSalesOrderDetailRow)
             Return rowSalesOrderDetailRow
@@ -803,34 +792,7 @@ Public Class AdventureWorksDataSet
         
         Public Overloads Function AddSalesOrderHeaderRow(ByVal RevisionNumber As Byte, ByVal OrderDate As Date, ByVal DueDate As Date, ByVal ShipDate As Date, ByVal Status As Byte, ByVal OnlineOrderFlag As Boolean, ByVal SalesOrderNumber As String, ByVal PurchaseOrderNumber As String, ByVal AccountNumber As String, ByVal CustomerID As Integer, ByVal ContactID As Integer, ByVal SalesPersonID As Integer, ByVal TerritoryID As Integer, ByVal BillToAddressID As Integer, ByVal ShipToAddressID As Integer, ByVal ShipMethodID As Integer, ByVal CreditCardID As Integer, ByVal CreditCardApprovalCode As String, ByVal CurrencyRateID As Integer, ByVal SubTotal As Decimal, ByVal TaxAmt As Decimal, ByVal Freight As Decimal, ByVal TotalDue As Decimal, ByVal Comment As String, ByVal rowguid As System.Guid, ByVal ModifiedDate As Date) As SalesOrderHeaderRow
             Dim rowSalesOrderHeaderRow As SalesOrderHeaderRow = CType(Me.NewRow,SalesOrderHeaderRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing}
-            columnValuesArray(0) = Nothing
-            columnValuesArray(1) = RevisionNumber
-            columnValuesArray(2) = OrderDate
-            columnValuesArray(3) = DueDate
-            columnValuesArray(4) = ShipDate
-            columnValuesArray(5) = Status
-            columnValuesArray(6) = OnlineOrderFlag
-            columnValuesArray(7) = SalesOrderNumber
-            columnValuesArray(8) = PurchaseOrderNumber
-            columnValuesArray(9) = AccountNumber
-            columnValuesArray(10) = CustomerID
-            columnValuesArray(11) = ContactID
-            columnValuesArray(12) = SalesPersonID
-            columnValuesArray(13) = TerritoryID
-            columnValuesArray(14) = BillToAddressID
-            columnValuesArray(15) = ShipToAddressID
-            columnValuesArray(16) = ShipMethodID
-            columnValuesArray(17) = CreditCardID
-            columnValuesArray(18) = CreditCardApprovalCode
-            columnValuesArray(19) = CurrencyRateID
-            columnValuesArray(20) = SubTotal
-            columnValuesArray(21) = TaxAmt
-            columnValuesArray(22) = Freight
-            columnValuesArray(23) = TotalDue
-            columnValuesArray(24) = Comment
-            columnValuesArray(25) = rowguid
-            columnValuesArray(26) = ModifiedDate
+            Dim columnValuesArray() As Object = New Object() {Nothing, RevisionNumber, OrderDate, DueDate, ShipDate, Status, OnlineOrderFlag, SalesOrderNumber, PurchaseOrderNumber, AccountNumber, CustomerID, ContactID, SalesPersonID, TerritoryID, BillToAddressID, ShipToAddressID, ShipMethodID, CreditCardID, CreditCardApprovalCode, CurrencyRateID, SubTotal, TaxAmt, Freight, TotalDue, Comment, rowguid, ModifiedDate}
             rowSalesOrderHeaderRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowSalesOrderHeaderRow)
             Return rowSalesOrderHeaderRow
