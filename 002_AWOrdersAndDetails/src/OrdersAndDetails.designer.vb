@@ -20,7 +20,7 @@ Partial Class OrdersAndDetails
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim ComponentResourceManager As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(OrdersAndDetails))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(OrdersAndDetails))
         Dim SalesOrderIDLabel As System.Windows.Forms.Label
         Dim RevisionNumberLabel As System.Windows.Forms.Label
         Dim OrderDateLabel As System.Windows.Forms.Label
@@ -45,12 +45,12 @@ Partial Class OrdersAndDetails
         Dim FreightLabel As System.Windows.Forms.Label
         Dim TotalDueLabel As System.Windows.Forms.Label
         Dim CommentLabel As System.Windows.Forms.Label
-        Dim SalesOrderDetailDataGridView_UnitPriceColumn As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
-        Dim SalesOrderDetailDataGridView_UnitPriceDiscountColumn As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
-        Dim SalesOrderDetailDataGridView_LineTotalColumn0 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
-        Dim SalesOrderDetailDataGridView_ModifiedDateColumn As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim StatusLabel As System.Windows.Forms.Label
-        Dim ModifiedDateLabel1 As System.Windows.Forms.Label
+        Dim ModifiedDateLabel As System.Windows.Forms.Label
         Me.AdventureWorksDataSet = New AWOrdersAndDetails.AdventureWorksDataSet
         Me.SalesOrderHeaderBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.SalesOrderHeaderTableAdapter = New AWOrdersAndDetails.AdventureWorksDataSetTableAdapters.SalesOrderHeaderTableAdapter
@@ -132,7 +132,7 @@ Partial Class OrdersAndDetails
         TotalDueLabel = New System.Windows.Forms.Label
         CommentLabel = New System.Windows.Forms.Label
         StatusLabel = New System.Windows.Forms.Label
-        ModifiedDateLabel1 = New System.Windows.Forms.Label
+        ModifiedDateLabel = New System.Windows.Forms.Label
         CType(Me.AdventureWorksDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SalesOrderHeaderBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SalesOrderHeaderBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -366,14 +366,14 @@ Partial Class OrdersAndDetails
         StatusLabel.TabIndex = 55
         StatusLabel.Text = "Status:"
         '
-        'ModifiedDateLabel1
+        'ModifiedDateLabel
         '
-        ModifiedDateLabel1.AutoSize = True
-        ModifiedDateLabel1.Location = New System.Drawing.Point(399, 290)
-        ModifiedDateLabel1.Name = "ModifiedDateLabel1"
-        ModifiedDateLabel1.Size = New System.Drawing.Size(77, 14)
-        ModifiedDateLabel1.TabIndex = 56
-        ModifiedDateLabel1.Text = "Modified Date:"
+        ModifiedDateLabel.AutoSize = True
+        ModifiedDateLabel.Location = New System.Drawing.Point(399, 290)
+        ModifiedDateLabel.Name = "ModifiedDateLabel"
+        ModifiedDateLabel.Size = New System.Drawing.Size(77, 14)
+        ModifiedDateLabel.TabIndex = 56
+        ModifiedDateLabel.Text = "Modified Date:"
         '
         'AdventureWorksDataSet
         '
@@ -409,7 +409,7 @@ Partial Class OrdersAndDetails
         'bindingNavigatorAddNewItem
         '
         Me.bindingNavigatorAddNewItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.bindingNavigatorAddNewItem.Image = CType(ComponentResourceManager.GetObject("bindingNavigatorAddNewItem.Image"), System.Drawing.Image)
+        Me.bindingNavigatorAddNewItem.Image = CType(resources.GetObject("bindingNavigatorAddNewItem.Image"), System.Drawing.Image)
         Me.bindingNavigatorAddNewItem.Name = "bindingNavigatorAddNewItem"
         Me.bindingNavigatorAddNewItem.Text = "Add new"
         '
@@ -422,21 +422,21 @@ Partial Class OrdersAndDetails
         'bindingNavigatorDeleteItem
         '
         Me.bindingNavigatorDeleteItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.bindingNavigatorDeleteItem.Image = CType(ComponentResourceManager.GetObject("bindingNavigatorDeleteItem.Image"), System.Drawing.Image)
+        Me.bindingNavigatorDeleteItem.Image = CType(resources.GetObject("bindingNavigatorDeleteItem.Image"), System.Drawing.Image)
         Me.bindingNavigatorDeleteItem.Name = "bindingNavigatorDeleteItem"
         Me.bindingNavigatorDeleteItem.Text = "Delete"
         '
         'bindingNavigatorMoveFirstItem
         '
         Me.bindingNavigatorMoveFirstItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.bindingNavigatorMoveFirstItem.Image = CType(ComponentResourceManager.GetObject("bindingNavigatorMoveFirstItem.Image"), System.Drawing.Image)
+        Me.bindingNavigatorMoveFirstItem.Image = CType(resources.GetObject("bindingNavigatorMoveFirstItem.Image"), System.Drawing.Image)
         Me.bindingNavigatorMoveFirstItem.Name = "bindingNavigatorMoveFirstItem"
         Me.bindingNavigatorMoveFirstItem.Text = "Move first"
         '
         'bindingNavigatorMovePreviousItem
         '
         Me.bindingNavigatorMovePreviousItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.bindingNavigatorMovePreviousItem.Image = CType(ComponentResourceManager.GetObject("bindingNavigatorMovePreviousItem.Image"), System.Drawing.Image)
+        Me.bindingNavigatorMovePreviousItem.Image = CType(resources.GetObject("bindingNavigatorMovePreviousItem.Image"), System.Drawing.Image)
         Me.bindingNavigatorMovePreviousItem.Name = "bindingNavigatorMovePreviousItem"
         Me.bindingNavigatorMovePreviousItem.Text = "Move previous"
         '
@@ -459,14 +459,14 @@ Partial Class OrdersAndDetails
         'bindingNavigatorMoveNextItem
         '
         Me.bindingNavigatorMoveNextItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.bindingNavigatorMoveNextItem.Image = CType(ComponentResourceManager.GetObject("bindingNavigatorMoveNextItem.Image"), System.Drawing.Image)
+        Me.bindingNavigatorMoveNextItem.Image = CType(resources.GetObject("bindingNavigatorMoveNextItem.Image"), System.Drawing.Image)
         Me.bindingNavigatorMoveNextItem.Name = "bindingNavigatorMoveNextItem"
         Me.bindingNavigatorMoveNextItem.Text = "Move next"
         '
         'bindingNavigatorMoveLastItem
         '
         Me.bindingNavigatorMoveLastItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.bindingNavigatorMoveLastItem.Image = CType(ComponentResourceManager.GetObject("bindingNavigatorMoveLastItem.Image"), System.Drawing.Image)
+        Me.bindingNavigatorMoveLastItem.Image = CType(resources.GetObject("bindingNavigatorMoveLastItem.Image"), System.Drawing.Image)
         Me.bindingNavigatorMoveLastItem.Name = "bindingNavigatorMoveLastItem"
         Me.bindingNavigatorMoveLastItem.Text = "Move last"
         '
@@ -477,7 +477,7 @@ Partial Class OrdersAndDetails
         'bindingNavigatorSaveItem
         '
         Me.bindingNavigatorSaveItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.bindingNavigatorSaveItem.Image = CType(ComponentResourceManager.GetObject("bindingNavigatorSaveItem.Image"), System.Drawing.Image)
+        Me.bindingNavigatorSaveItem.Image = CType(resources.GetObject("bindingNavigatorSaveItem.Image"), System.Drawing.Image)
         Me.bindingNavigatorSaveItem.Name = "bindingNavigatorSaveItem"
         Me.bindingNavigatorSaveItem.Text = "Save Data"
         '
@@ -748,8 +748,8 @@ Partial Class OrdersAndDetails
         'DataGridViewTextBoxColumn6
         '
         Me.DataGridViewTextBoxColumn6.DataPropertyName = "UnitPrice"
-        SalesOrderDetailDataGridView_UnitPriceColumn.Format = "C2"
-        Me.DataGridViewTextBoxColumn6.DefaultCellStyle = SalesOrderDetailDataGridView_UnitPriceColumn
+        DataGridViewCellStyle1.Format = "C2"
+        Me.DataGridViewTextBoxColumn6.DefaultCellStyle = DataGridViewCellStyle1
         Me.DataGridViewTextBoxColumn6.HeaderText = "Unit Price"
         Me.DataGridViewTextBoxColumn6.Name = "UnitPrice"
         Me.DataGridViewTextBoxColumn6.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
@@ -758,8 +758,8 @@ Partial Class OrdersAndDetails
         'DataGridViewTextBoxColumn7
         '
         Me.DataGridViewTextBoxColumn7.DataPropertyName = "UnitPriceDiscount"
-        SalesOrderDetailDataGridView_UnitPriceDiscountColumn.Format = "P1"
-        Me.DataGridViewTextBoxColumn7.DefaultCellStyle = SalesOrderDetailDataGridView_UnitPriceDiscountColumn
+        DataGridViewCellStyle2.Format = "P1"
+        Me.DataGridViewTextBoxColumn7.DefaultCellStyle = DataGridViewCellStyle2
         Me.DataGridViewTextBoxColumn7.HeaderText = "Unit Price Discount"
         Me.DataGridViewTextBoxColumn7.Name = "UnitPriceDiscount"
         Me.DataGridViewTextBoxColumn7.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
@@ -768,8 +768,8 @@ Partial Class OrdersAndDetails
         'DataGridViewTextBoxColumn8
         '
         Me.DataGridViewTextBoxColumn8.DataPropertyName = "LineTotal"
-        SalesOrderDetailDataGridView_LineTotalColumn0.Format = "C2"
-        Me.DataGridViewTextBoxColumn8.DefaultCellStyle = SalesOrderDetailDataGridView_LineTotalColumn0
+        DataGridViewCellStyle3.Format = "C2"
+        Me.DataGridViewTextBoxColumn8.DefaultCellStyle = DataGridViewCellStyle3
         Me.DataGridViewTextBoxColumn8.HeaderText = "Line Total"
         Me.DataGridViewTextBoxColumn8.Name = "LineTotal"
         Me.DataGridViewTextBoxColumn8.ReadOnly = True
@@ -795,8 +795,8 @@ Partial Class OrdersAndDetails
         'DataGridViewTextBoxColumn11
         '
         Me.DataGridViewTextBoxColumn11.DataPropertyName = "ModifiedDate"
-        SalesOrderDetailDataGridView_ModifiedDateColumn.Format = "d"
-        Me.DataGridViewTextBoxColumn11.DefaultCellStyle = SalesOrderDetailDataGridView_ModifiedDateColumn
+        DataGridViewCellStyle4.Format = "d"
+        Me.DataGridViewTextBoxColumn11.DefaultCellStyle = DataGridViewCellStyle4
         Me.DataGridViewTextBoxColumn11.HeaderText = "Modified Date"
         Me.DataGridViewTextBoxColumn11.Name = "ModifiedDate"
         Me.DataGridViewTextBoxColumn11.ReadOnly = True
@@ -818,7 +818,7 @@ Partial Class OrdersAndDetails
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(632, 477)
-        Me.Controls.Add(ModifiedDateLabel1)
+        Me.Controls.Add(ModifiedDateLabel)
         Me.Controls.Add(Me.ModifiedDateTextBox)
         Me.Controls.Add(Me.SalesOrderDetailDataGridView)
         Me.Controls.Add(StatusLabel)
