@@ -37,7 +37,7 @@ Public Class OrdersAndDetails
         End Try
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub OrdersAndDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.SalesOrderHeaderTableAdapter.FillTop1000Headers(Me.AdventureWorksDataSet.SalesOrderHeader)
         Me.SalesOrderDetailTableAdapter.FillTop1000Details(Me.AdventureWorksDataSet.SalesOrderDetail)
         ' Under Mono a BindingSource chained through a relation loses it in InitializeComponent and

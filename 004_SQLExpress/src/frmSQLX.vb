@@ -3,31 +3,31 @@ Imports System.Management
 
 Public Class frmSQLX
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSQLX_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim strPath As String = "\root\Microsoft\SQLServer\ComputerManagement"
         Dim strQuery As String = "SqlService.ServiceName='MSSQL$SQLEXPRESS'," + _
                                  "SQLServiceType=1"
         Dim objServiceClass As Management.ManagementObject
         Dim objWMistate As Object
-        Dim MyString As String
+        Dim strMessage As String
 
         objServiceClass = New ManagementObject(strPath, strQuery, Nothing)
         objWMistate = objServiceClass.Item("State")
 
-        MyString = Nothing
+        strMessage = Nothing
         If objWMistate Is Nothing Then
             ' XP SP2 firewall bombed WMI query
-            MyString = "The .\SQLEXPRESS instance is missing or not registered with WMI."
-            MyString = MyString + vbCrLf + vbCrLf + _
+            strMessage = "The .\SQLEXPRESS instance is missing or not registered with WMI."
+            strMessage = strMessage + vbCrLf + vbCrLf + _
                        "Click OK to attempt to continue or change the connection string."
         ElseIf CUInt(objWMistate) = 1 Then
             ' installed but not running
-            MyString = "The .\SQLEXPRESS instance is installed but not running."
-            MyString = MyString + vbCrLf + vbCrLf + _
+            strMessage = "The .\SQLEXPRESS instance is installed but not running."
+            strMessage = strMessage + vbCrLf + vbCrLf + _
                        "Click OK to attempt to start the MSSQL$SQLEXPRESS service."
         End If
-        ' MyString stays Nothing for a running instance, so no box appears.
-        If Not (MyString Is Nothing) Then MsgBox(MyString, MsgBoxStyle.Information, "MSSQL$SQLEXPRESS Instance Problem")
+        ' strMessage stays Nothing for a running instance, so no box appears.
+        If Not (strMessage Is Nothing) Then MsgBox(strMessage, MsgBoxStyle.Information, "MSSQL$SQLEXPRESS Instance Problem")
 
         ' 1=stopped or 4=running; 2, 3, 5 and 6 are a start, stop, continue or pause under way, 7=paused
         If objWMistate IsNot Nothing AndAlso CUInt(objWMistate) <> 4 Then
