@@ -1,5 +1,6 @@
-''' <summary>Jobs D1 to D3 through the library's own Order_DetailsTableAdapter, against the SQL
-''' Server stand-in. Each test works on lines of its own (products 90 and up).</summary>
+''' <summary>Fill, GetData, Update and the direct Insert and Delete of the library's own
+''' Order_DetailsTableAdapter, against the SQL Server stand-in. Each test works on lines of its own
+''' (products 90 and up).</summary>
 Public Class Order_DetailsTableAdapterTests
 
     Private ReadOnly m_adapter As Object = New SQLExpress.NorthwindDataSetTableAdapters.Order_DetailsTableAdapter()

@@ -1,6 +1,7 @@
 Imports AWOrdersAndDetails.AdventureWorksDataSetTableAdapters
 
-''' <summary>Jobs B1 to B5 through the OrdersAndDetails form, against the SQL Server stand-in.</summary>
+''' <summary>Loading, browsing, editing, saving and deleting orders through the OrdersAndDetails form,
+''' against the SQL Server stand-in.</summary>
 Public Class FormTests
     Implements IDisposable
 

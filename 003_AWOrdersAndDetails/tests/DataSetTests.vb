@@ -1,4 +1,4 @@
-''' <summary>Job C4: the typed data set, with no server.</summary>
+''' <summary>The typed data set, with no server.</summary>
 Public Class DataSetTests
 
     Private Shared Function AddHeader(ByVal ds As AdventureWorksDataSet) As AdventureWorksDataSet.SalesOrderHeaderRow

@@ -1,7 +1,7 @@
 Imports AWOrdersAndDetails.AdventureWorksDataSetTableAdapters
 
-''' <summary>Jobs C1 to C3 through the library's TableAdapters, against the SQL Server stand-in
-''' started on the seed data (README).</summary>
+''' <summary>Fill, Update and the direct Insert, Update and Delete of the library's TableAdapters,
+''' against the SQL Server stand-in started on the seed data (README).</summary>
 Public Class TableAdapterTests
 
     ' A fresh order of the test's own, made through the header adapter's direct Insert; returns its ID.

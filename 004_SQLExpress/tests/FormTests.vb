@@ -1,7 +1,8 @@
 Imports SQLExpress.NorthwindDataSetTableAdapters
 
-''' <summary>Jobs A1 to A4 through frmSQLX, against the SQL Server stand-in on port 1433 and the
-''' stand-ins for WMI and the service control manager, pointed at a registration of the test's own.</summary>
+''' <summary>The start-up service check, loading, browsing and saving customers through frmSQLX,
+''' against the SQL Server stand-in on port 1433 and the stand-ins for WMI and the service control
+''' manager, pointed at a registration of the test's own.</summary>
 Public Class FormTests
     Implements IDisposable
 
